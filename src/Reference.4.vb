@@ -1965,3 +1965,130 @@ Partial Public Class connectDIDInput
         End Set
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4927"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="https://voip.ms/api/schema")>  _
+Partial Public Class addPaymentInput
+    
+    Private api_usernameField As String
+    
+    Private api_passwordField As String
+    
+    Private clientField As String
+    
+    Private paymentField As Decimal
+    
+    Private descriptionField As String
+    
+    Private testField As Boolean
+    
+    '''<remarks/>
+    Public Property api_username() As String
+        Get
+            Return Me.api_usernameField
+        End Get
+        Set
+            Me.api_usernameField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property api_password() As String
+        Get
+            Return Me.api_passwordField
+        End Get
+        Set
+            Me.api_passwordField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.SoapElementAttribute(DataType:="integer")>  _
+    Public Property client() As String
+        Get
+            Return Me.clientField
+        End Get
+        Set
+            Me.clientField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property payment() As Decimal
+        Get
+            Return Me.paymentField
+        End Get
+        Set
+            Me.paymentField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property description() As String
+        Get
+            Return Me.descriptionField
+        End Get
+        Set
+            Me.descriptionField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property test() As Boolean
+        Get
+            Return Me.testField
+        End Get
+        Set
+            Me.testField = value
+        End Set
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4927"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.SoapTypeAttribute([Namespace]:="https://voip.ms/api/schema")>  _
+Partial Public Class cancelDIDInput
+    
+    Private api_usernameField As String
+    
+    Private api_passwordField As String
+    
+    Private didField As String
+    
+    '''<remarks/>
+    Public Property api_username() As String
+        Get
+            Return Me.api_usernameField
+        End Get
+        Set
+            Me.api_usernameField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property api_password() As String
+        Get
+            Return Me.api_passwordField
+        End Get
+        Set
+            Me.api_passwordField = value
+        End Set
+    End Property
+    
+    '''<remarks/>
+    Public Property did() As String
+        Get
+            Return Me.didField
+        End Get
+        Set
+            Me.didField = value
+        End Set
+    End Property
+End Class
