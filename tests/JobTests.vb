@@ -57,7 +57,7 @@ Public Class JobTests
         Assert.DoesNotContain(reply, Function(item) CStr(item).StartsWith("api_password"))
     End Sub
 
-    Private Shared Function Await(Of T As EventArgs)(ByVal start As Action(Of Action(Of Object, T))) As T
+    Private Shared Function WaitForCompleted(Of T As EventArgs)(ByVal start As Action(Of Action(Of Object, T))) As T
         Dim done As New ManualResetEvent(False)
         Dim received As T = Nothing
         start(Sub(sender, e)
@@ -143,7 +143,7 @@ Public Class JobTests
     Public Sub Async_call_raises_its_Completed_event()
         Dim client As RalreVik_Service = Service()
         Dim state As New Object()
-        Dim e As getBalanceCompletedEventArgs = Await(Of getBalanceCompletedEventArgs)(
+        Dim e As getBalanceCompletedEventArgs = WaitForCompleted(Of getBalanceCompletedEventArgs)(
             Sub(handler)
                 AddHandler client.getBalanceCompleted, Sub(sender, args) handler(sender, args)
                 client.getBalanceAsync(New getBalanceInput With {.api_username = "alice", .api_password = "secret", .advanced = True}, state)
@@ -159,7 +159,7 @@ Public Class JobTests
         Assert.Contains("missing_credentials", fault.Message)
 
         Dim client As RalreVik_Service = Service()
-        Dim e As getIPCompletedEventArgs = Await(Of getIPCompletedEventArgs)(
+        Dim e As getIPCompletedEventArgs = WaitForCompleted(Of getIPCompletedEventArgs)(
             Sub(handler)
                 AddHandler client.getIPCompleted, Sub(sender, args) handler(sender, args)
                 client.getIPAsync(New getIPInput With {.api_username = "alice"})
@@ -176,7 +176,7 @@ Public Class JobTests
             Dim client As New RalreVik_Service()
             client.Url = "http://localhost:" & CType(silent.LocalEndpoint, IPEndPoint).Port & "/"
             Dim state As New Object()
-            Dim e As getServersInfoCompletedEventArgs = Await(Of getServersInfoCompletedEventArgs)(
+            Dim e As getServersInfoCompletedEventArgs = WaitForCompleted(Of getServersInfoCompletedEventArgs)(
                 Sub(handler)
                     AddHandler client.getServersInfoCompleted, Sub(sender, args) handler(sender, args)
                     client.getServersInfoAsync(New getServersInfoInput With {.api_username = "alice", .api_password = "secret"}, state)
