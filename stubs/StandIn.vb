@@ -52,7 +52,7 @@ Public Class StandInServer
         Dim namespaces As New XmlNamespaceManager(request.NameTable)
         namespaces.AddNamespace("soap", SoapNs)
         Dim body As XmlElement = CType(request.SelectSingleNode("/soap:Envelope/soap:Body", namespaces), XmlElement)
-        Dim operation As XmlElement = FirstElement(body)
+        Dim operation As XmlElement = CType(body.SelectSingleNode("*"), XmlElement)
         Dim fields As XmlElement = CType(operation.SelectSingleNode("*[local-name()='params']"), XmlElement)
         Dim href As String = fields.GetAttribute("href")
         If href.StartsWith("#") Then
@@ -97,13 +97,6 @@ Public Class StandInServer
         context.Response.OutputStream.Write(reply.ToArray(), 0, CInt(reply.Length))
         context.Response.Close()
     End Sub
-
-    Private Shared Function FirstElement(ByVal parent As XmlNode) As XmlElement
-        For Each node As XmlNode In parent.ChildNodes
-            If node.NodeType = XmlNodeType.Element Then Return CType(node, XmlElement)
-        Next
-        Return Nothing
-    End Function
 End Class
 
 Module Program
